@@ -1651,7 +1651,7 @@ Partial Public Class FrmMain
         Me.llNamtuk.BackColor = System.Drawing.Color.Transparent
         Me.llNamtuk.Font = New System.Drawing.Font("Tahoma", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.llNamtuk.LinkColor = System.Drawing.Color.White
-        Me.llNamtuk.Location = New System.Drawing.Point(421, 425)
+        Me.llNamtuk.Location = New System.Drawing.Point(300, 425)
         Me.llNamtuk.Margin = New System.Windows.Forms.Padding(0)
         Me.llNamtuk.Name = "llNamtuk"
         Me.llNamtuk.Size = New System.Drawing.Size(151, 22)

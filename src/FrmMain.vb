@@ -58,4 +58,55 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Shows the one frame given and hides the others.
+    ''' </summary>
+    Private Sub ShowFrame(ByVal frame As ecFrame)
+        _FrameId = frame
+        pnlHome.Visible = (frame = ecFrame.ecMain)
+        pnlTextEffects.Visible = (frame = ecFrame.ecTextEffects)
+        pnlImageEffects.Visible = (frame = ecFrame.ecImageEffects)
+        pnlGeneral.Visible = (frame = ecFrame.ecGeneral)
+        pnlParts.Visible = (frame = ecFrame.ecParts)
+    End Sub
+
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ShowFrame(_FrameId)
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        ShowFrame(ecFrame.ecMain)
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        ShowFrame(ecFrame.ecGeneral)
+    End Sub
+
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        ShowFrame(ecFrame.ecParts)
+    End Sub
+
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        ShowFrame(ecFrame.ecTextEffects)
+    End Sub
+
+    Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
+        ShowFrame(ecFrame.ecImageEffects)
+    End Sub
+
+    Private Sub cmdNavigation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNavigation.Click
+        ' ecParts is the last frame: Next comes back to ecMain.
+        ShowFrame(If(_FrameId = ecFrame.ecParts, ecFrame.ecMain, _FrameId + 1))
+    End Sub
+
+    Private Sub llNamtuk_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llNamtuk.LinkClicked
+        Dim site As String = "http://" & llNamtuk.Text
+        ' Mono hands no web address to the shell: on Unix the desktop's own opener takes it.
+        If System.Environment.OSVersion.Platform = System.PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", site)
+        Else
+            System.Diagnostics.Process.Start(site)
+        End If
+    End Sub
+
 End Class
