@@ -76,7 +76,7 @@ Namespace MyFramePanelNET
         Private ReadOnly _Header As New Part(Me)
         Private ReadOnly _Body As New Part(Me)
         Private ReadOnly _Footer As New Part(Me)
-        Private ReadOnly _Tip As New ToolTip()
+        Private ReadOnly _Tip As New ToolTip() With {.ShowAlways = True}
         Private WithEvents _FadeTimer As New Timer() With {.Interval = 60, .Enabled = True}
         Private _MouseOver As Boolean
         Private _Appearance As ecAppearance
