@@ -91,16 +91,11 @@ Public Class AppearanceTests
                                         Next
                                     End Sub
             closer.Start()
-            InvokeOnClick(form.lblParts_Color1)
+            Raise(form.lblParts_Color1, "OnClick")
             Assert.Equal(colour, form.pnlParts_Sample.Header.BackColor)
             Assert.Equal(colour, form.lblParts_Color1.BackColor)
             Assert.Equal(before, Drawn(form.pnlParts_Sample))
         End Using
-    End Sub
-
-    ''' <summary>Clicks a label as a user does, through its protected OnClick.</summary>
-    Private Shared Sub InvokeOnClick(ByVal label As Label)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(label, {EventArgs.Empty})
     End Sub
 
 End Class

@@ -56,7 +56,7 @@ Public Class EffectsTests
             Dim plain = Drawn(sample)
             form.cboImageEffects_Effect.SelectedItem = "Mirror"
             Assert.Equal(plain, Drawn(sample))
-            GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(sample, {EventArgs.Empty})
+            Raise(sample, "OnMouseEnter")
             Assert.NotEqual(plain, Drawn(sample))
         End Using
     End Sub

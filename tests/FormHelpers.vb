@@ -1,4 +1,4 @@
-Friend Module Snapshot
+Friend Module FormHelpers
 
     ''' <summary>What the control draws now, as PNG bytes in base 64.</summary>
     Friend Function Drawn(ByVal control As Control) As String
@@ -8,5 +8,10 @@ Friend Module Snapshot
             Return Convert.ToBase64String(stream.ToArray())
         End Using
     End Function
+
+    ''' <summary>Calls a protected event method of the control (OnClick, OnMouseEnter), as a user's click or mouse does.</summary>
+    Friend Sub Raise(ByVal control As Control, ByVal method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    End Sub
 
 End Module
