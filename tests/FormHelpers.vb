@@ -9,9 +9,9 @@ Friend Module FormHelpers
         End Using
     End Function
 
-    ''' <summary>Calls a protected event method of the control (OnClick, OnMouseEnter), as a user's click or mouse does.</summary>
-    Friend Sub Raise(ByVal control As Control, ByVal method As String)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+    ''' <summary>Calls a protected event method of the control (OnClick, OnMouseEnter, OnLinkClicked), as a user's click or mouse does.</summary>
+    Friend Sub Raise(ByVal control As Control, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {If(e, EventArgs.Empty)})
     End Sub
 
 End Module

@@ -40,4 +40,31 @@ Public Class NavigationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub VendorLinkOpensTheVendorSite()
+        ' An xdg-open of the test's own, first on PATH, writes down the address it is given.
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        Dim opener = IO.Path.Combine(folder, "xdg-open"), opened = IO.Path.Combine(folder, "opened")
+        Dim path = Environment.GetEnvironmentVariable("PATH")
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(opener, "#!/bin/sh" & vbLf & "printf '%s' ""$*"" > """ & opened & ".part"" && mv """ & opened & ".part"" """ & opened & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & opener & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", folder & IO.Path.PathSeparator & path)
+        Try
+            Using form As New FrmMain()
+                form.Show()
+                Dim link = form.llNamtuk
+                Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+                Dim waited = Diagnostics.Stopwatch.StartNew()
+                Do Until IO.File.Exists(opened) OrElse waited.ElapsedMilliseconds > 5000
+                    Threading.Thread.Sleep(50)
+                Loop
+                Assert.Equal("http://www.componentvendor.example", IO.File.ReadAllText(opened))
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path)
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
 End Class
