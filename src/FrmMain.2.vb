@@ -411,7 +411,7 @@ Partial Public Class FrmMain
         'hsbTextEffects_Rotation
         '
         Me.hsbTextEffects_Rotation.Location = New System.Drawing.Point(63, 125)
-        Me.hsbTextEffects_Rotation.Maximum = 360
+        Me.hsbTextEffects_Rotation.Maximum = 369
         Me.hsbTextEffects_Rotation.Name = "hsbTextEffects_Rotation"
         Me.hsbTextEffects_Rotation.Size = New System.Drawing.Size(175, 17)
         Me.hsbTextEffects_Rotation.TabIndex = 10
@@ -428,7 +428,7 @@ Partial Public Class FrmMain
         'hsbTextEffects_Alpha
         '
         Me.hsbTextEffects_Alpha.Location = New System.Drawing.Point(63, 94)
-        Me.hsbTextEffects_Alpha.Maximum = 255
+        Me.hsbTextEffects_Alpha.Maximum = 264
         Me.hsbTextEffects_Alpha.Name = "hsbTextEffects_Alpha"
         Me.hsbTextEffects_Alpha.Size = New System.Drawing.Size(175, 17)
         Me.hsbTextEffects_Alpha.TabIndex = 8
@@ -615,7 +615,7 @@ Partial Public Class FrmMain
         'hsbImageEffects_Alpha
         '
         Me.hsbImageEffects_Alpha.Location = New System.Drawing.Point(63, 94)
-        Me.hsbImageEffects_Alpha.Maximum = 255
+        Me.hsbImageEffects_Alpha.Maximum = 264
         Me.hsbImageEffects_Alpha.Name = "hsbImageEffects_Alpha"
         Me.hsbImageEffects_Alpha.Size = New System.Drawing.Size(175, 17)
         Me.hsbImageEffects_Alpha.TabIndex = 8
@@ -883,7 +883,7 @@ Partial Public Class FrmMain
         'hsbGeneral_Corner_TopL
         '
         Me.hsbGeneral_Corner_TopL.Location = New System.Drawing.Point(79, 99)
-        Me.hsbGeneral_Corner_TopL.Maximum = 35
+        Me.hsbGeneral_Corner_TopL.Maximum = 44
         Me.hsbGeneral_Corner_TopL.Name = "hsbGeneral_Corner_TopL"
         Me.hsbGeneral_Corner_TopL.Size = New System.Drawing.Size(159, 17)
         Me.hsbGeneral_Corner_TopL.TabIndex = 25
@@ -900,7 +900,7 @@ Partial Public Class FrmMain
         'hsbGeneral_Corner_BotR
         '
         Me.hsbGeneral_Corner_BotR.Location = New System.Drawing.Point(79, 169)
-        Me.hsbGeneral_Corner_BotR.Maximum = 35
+        Me.hsbGeneral_Corner_BotR.Maximum = 44
         Me.hsbGeneral_Corner_BotR.Name = "hsbGeneral_Corner_BotR"
         Me.hsbGeneral_Corner_BotR.Size = New System.Drawing.Size(159, 17)
         Me.hsbGeneral_Corner_BotR.TabIndex = 23
@@ -917,7 +917,7 @@ Partial Public Class FrmMain
         'hsbGeneral_Corner_BotL
         '
         Me.hsbGeneral_Corner_BotL.Location = New System.Drawing.Point(79, 146)
-        Me.hsbGeneral_Corner_BotL.Maximum = 35
+        Me.hsbGeneral_Corner_BotL.Maximum = 44
         Me.hsbGeneral_Corner_BotL.Name = "hsbGeneral_Corner_BotL"
         Me.hsbGeneral_Corner_BotL.Size = New System.Drawing.Size(159, 17)
         Me.hsbGeneral_Corner_BotL.TabIndex = 21
@@ -934,7 +934,7 @@ Partial Public Class FrmMain
         'hsbGeneral_Corner_TopR
         '
         Me.hsbGeneral_Corner_TopR.Location = New System.Drawing.Point(79, 123)
-        Me.hsbGeneral_Corner_TopR.Maximum = 35
+        Me.hsbGeneral_Corner_TopR.Maximum = 44
         Me.hsbGeneral_Corner_TopR.Name = "hsbGeneral_Corner_TopR"
         Me.hsbGeneral_Corner_TopR.Size = New System.Drawing.Size(159, 17)
         Me.hsbGeneral_Corner_TopR.TabIndex = 19
@@ -1323,7 +1323,7 @@ Partial Public Class FrmMain
         'hsbParts_Height
         '
         Me.hsbParts_Height.Location = New System.Drawing.Point(86, 206)
-        Me.hsbParts_Height.Maximum = 60
+        Me.hsbParts_Height.Maximum = 69
         Me.hsbParts_Height.Minimum = 10
         Me.hsbParts_Height.Name = "hsbParts_Height"
         Me.hsbParts_Height.Size = New System.Drawing.Size(149, 17)

@@ -22,7 +22,7 @@ Public Class AppearanceTests
             Assert.Equal({Theme.Theme5, Theme.Theme5, Theme.Theme5}, {sample.Header.AppearanceTheme, sample.Body.AppearanceTheme, sample.Footer.AppearanceTheme})
             Dim black = Drawn(sample)
             Assert.NotEqual(glass, black)
-            form.hsbGeneral_Corner_BotR.Value = 35
+            ScrollToEnd(form.hsbGeneral_Corner_BotR)
             Assert.Equal(35S, sample.CornerBottomRight)
             Assert.Equal(12S, sample.CornerTopLeft)
             Assert.NotEqual(black, Drawn(sample))
@@ -69,8 +69,8 @@ Public Class AppearanceTests
             form.cboParts_GradientMode.SelectedItem = "Horizontal"
             Assert.Equal(Drawing2D.LinearGradientMode.Horizontal, sample.Footer.GradientMode)
             Dim gradient = Drawn(sample)
-            form.hsbParts_Height.Value = 50
-            Assert.Equal(50S, sample.Footer.Height)
+            ScrollToEnd(form.hsbParts_Height)
+            Assert.Equal(60S, sample.Footer.Height)
             Assert.NotEqual(gradient, Drawn(sample))
         End Using
     End Sub

@@ -21,6 +21,11 @@ Public Class EffectsTests
             form.hsbTextEffects_Rotation.Value = 45
             Assert.Equal(45, body.TextRotation)
             Assert.NotEqual(faded, Drawn(form.pnlTextEffects_Sample))
+            ' The far end of each bar is its top value.
+            ScrollToEnd(form.hsbTextEffects_Alpha)
+            Assert.Equal(255S, body.TextAlpha)
+            ScrollToEnd(form.hsbTextEffects_Rotation)
+            Assert.Equal(360, body.TextRotation)
         End Using
     End Sub
 
@@ -40,6 +45,8 @@ Public Class EffectsTests
             Assert.Equal(60S, body.ImageAlpha)
             Dim faded = Drawn(form.pnlImageEffects_Sample)
             Assert.NotEqual(before, faded)
+            ScrollToEnd(form.hsbImageEffects_Alpha)
+            Assert.Equal(255S, body.ImageAlpha)
             form.chkImageEffects_Stretch.Checked = True
             Assert.True(body.ImageStretch)
             Assert.NotEqual(faded, Drawn(form.pnlImageEffects_Sample))

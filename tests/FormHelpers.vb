@@ -9,9 +9,14 @@ Friend Module FormHelpers
         End Using
     End Function
 
-    ''' <summary>Calls a protected event method of the control (OnClick, OnMouseEnter, OnLinkClicked), as a user's click or mouse does.</summary>
+    ''' <summary>Calls a protected event method of the control (OnClick, OnMouseEnter, OnLinkClicked, OnKeyDown), as a user's click, mouse or key does.</summary>
     Friend Sub Raise(ByVal control As Control, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
         control.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Takes the scroll bar to its far end, as a user's End key does.</summary>
+    Friend Sub ScrollToEnd(ByVal bar As ScrollBar)
+        Raise(bar, "OnKeyDown", New KeyEventArgs(Keys.End))
     End Sub
 
 End Module
